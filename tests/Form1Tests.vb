@@ -8,25 +8,17 @@ Public Class Form1Tests
         Return form
     End Function
 
-    <Fact>
-    Public Sub SomarMostraASomaEOsRotulosDaSoma()
+    <Theory>
+    <InlineData("123", "+", "45", "168", "Parcela 1", "Parcela 2", "SOMA")>
+    <InlineData("50", "-", "80", "-30", "Minuendo", "Subtraendo", "DIFERENÇA")>
+    Public Sub BotaoDaOperacaoMostraOResultadoEOsRotulos(ByVal numero1 As String, ByVal operacao As String, ByVal numero2 As String,
+                                                         ByVal resultado As String, ParamArray rotulos As String())
         Using form = FormAberto()
-            form.txtNumero1.Text = "123"
-            form.txtNumero2.Text = "45"
-            form.btnSomar.PerformClick()
-            Assert.Equal("168", form.txtResultado.Text)
-            Assert.Equal({"Parcela 1", "Parcela 2", "SOMA"}, {form.lblNum1.Text, form.lblNum2.Text, form.lblResultado.Text})
-        End Using
-    End Sub
-
-    <Fact>
-    Public Sub SubtrairMostraADiferencaEOsRotulosDaDiferenca()
-        Using form = FormAberto()
-            form.txtNumero1.Text = "50"
-            form.txtNumero2.Text = "80"
-            form.btnSubtrair.PerformClick()
-            Assert.Equal("-30", form.txtResultado.Text)
-            Assert.Equal({"Minuendo", "Subtraendo", "DIFERENÇA"}, {form.lblNum1.Text, form.lblNum2.Text, form.lblResultado.Text})
+            form.txtNumero1.Text = numero1
+            form.txtNumero2.Text = numero2
+            form.Controls.OfType(Of Button)().Single(Function(botao) botao.Text = operacao).PerformClick()
+            Assert.Equal(resultado, form.txtResultado.Text)
+            Assert.Equal(rotulos, {form.lblNum1.Text, form.lblNum2.Text, form.lblResultado.Text})
         End Using
     End Sub
 
