@@ -6,8 +6,8 @@ Public Class Form1
             ' Captions are set before parsing, so they show the operation even when the input then
             ' fails to convert.
             Rotulos("+")
-            ' Empty text, pasted non-digits or values above 2147483647 throw here and land in the
-            ' catch below.
+            ' Empty text, pasted non-digits or values above Integer.MaxValue throw here and land
+            ' in the catch below.
             Dim Parcela1 As Integer = Convert.ToInt32(txtNumero1.Text)
             Dim Parcela2 As Integer = Convert.ToInt32(txtNumero2.Text)
 
